@@ -1,0 +1,36 @@
+Imports WindowsApplication101.materialsDataSetTableAdapters
+
+Public Class Form1
+
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.FullInfoTableAdapter.Fill(Me.MaterialsDataSet.FullInfo)
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim selectForm As Form2 = New Form2
+        selectForm.ShowDialog()
+        Dim materialId As String = selectForm.MID
+        ' ClearBeforeFill is set, so this replaces any earlier tube choice.
+        Me.MaterialsTableAdapter.FillByMaterialID(Me.TubeDS.materials, materialId)
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim selectForm As Form2 = New Form2
+        selectForm.ShowDialog()
+        Dim materialId As String = selectForm.MID
+        Me.MaterialsTableAdapter.FillByMaterialID(Me.CapDS.materials, materialId)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If Me.Material_idTextBox.Text = "" Or Me.Material_idTextBox1.Text = "" Then Return
+        ' Tube id goes first, cap id second; CInt needs whole numbers in both boxes.
+        Me.ProductTableAdapter1.Insert(CInt(Me.Material_idTextBox.Text), CInt(Me.Material_idTextBox1.Text))
+        Me.FullInfoTableAdapter.Fill(Me.MaterialsDataSet.FullInfo)
+        ' Clearing both pickers blanks the bound boxes, so the next Add needs fresh selections.
+        Me.CapDS.materials.Rows.Clear()
+        Me.TubeDS.materials.Rows.Clear()
+    End Sub
+End Class
