@@ -1645,3 +1645,135 @@ Public Class materialsDataSet
         End Property
     End Class
 End Class
+
+Namespace materialsDataSetTableAdapters
+    
+    '''<summary>
+    '''What the table adapters share: a data adapter on the materials database that the connection string
+    '''materialsConnectionString in app.config names, and ClearBeforeFill.
+    '''</summary>
+    Public MustInherit Class SqliteTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Protected ReadOnly Connection As Global.Mono.Data.Sqlite.SqliteConnection = New Global.Mono.Data.Sqlite.SqliteConnection(Global.System.Configuration.ConfigurationManager.ConnectionStrings("materialsConnectionString").ConnectionString)
+        
+        Protected ReadOnly Adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        Protected Function NewCommand(ByVal commandText As String, ByVal ParamArray parameters() As Global.Mono.Data.Sqlite.SqliteParameter) As Global.Mono.Data.Sqlite.SqliteCommand
+            Dim command As Global.Mono.Data.Sqlite.SqliteCommand = New Global.Mono.Data.Sqlite.SqliteCommand(commandText, Me.Connection)
+            command.Parameters.AddRange(parameters)
+            Return command
+        End Function
+        
+        Protected Function FillBy(ByVal dataTable As Global.System.Data.DataTable, ByVal command As Global.Mono.Data.Sqlite.SqliteCommand) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Me.Adapter.SelectCommand = command
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        Friend Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Reads and writes the table materials.
+    '''</summary>
+    Public Class materialsTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            Me.Adapter.InsertCommand = Me.NewCommand("INSERT INTO materials (material_name, material_info) VALUES (@material_name, @material_info)", New Global.Mono.Data.Sqlite.SqliteParameter("@material_name", Global.System.Data.DbType.String, "material_name"), New Global.Mono.Data.Sqlite.SqliteParameter("@material_info", Global.System.Data.DbType.String, "material_info"))
+            Me.Adapter.UpdateCommand = Me.NewCommand("UPDATE materials SET material_name = @material_name, material_info = @material_info WHERE material_id = @Original_material_id", New Global.Mono.Data.Sqlite.SqliteParameter("@material_name", Global.System.Data.DbType.String, "material_name"), New Global.Mono.Data.Sqlite.SqliteParameter("@material_info", Global.System.Data.DbType.String, "material_info"), New Global.Mono.Data.Sqlite.SqliteParameter("@Original_material_id", Global.System.Data.DbType.Int32, "material_id", Global.System.Data.DataRowVersion.Original))
+            Me.Adapter.DeleteCommand = Me.NewCommand("DELETE FROM materials WHERE material_id = @Original_material_id", New Global.Mono.Data.Sqlite.SqliteParameter("@Original_material_id", Global.System.Data.DbType.Int32, "material_id", Global.System.Data.DataRowVersion.Original))
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As materialsDataSet.materialsDataTable) As Integer
+            Return Me.FillBy(dataTable, Me.NewCommand("SELECT material_id, material_name, material_info FROM materials"))
+        End Function
+        
+        Public Overridable Function FillByMaterialID(ByVal dataTable As materialsDataSet.materialsDataTable, ByVal material_id As Integer) As Integer
+            Return Me.FillBy(dataTable, Me.NewCommand("SELECT material_id, material_name, material_info FROM materials WHERE material_id = @material_id", New Global.Mono.Data.Sqlite.SqliteParameter("@material_id", material_id)))
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Writes the table Product.
+    '''</summary>
+    Public Class ProductTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Sub New()
+            Me.Adapter.InsertCommand = Me.NewCommand("INSERT INTO Product (TubeID, CapID) VALUES (@TubeID, @CapID)", New Global.Mono.Data.Sqlite.SqliteParameter("@TubeID", Global.System.Data.DbType.Int32, "TubeID"), New Global.Mono.Data.Sqlite.SqliteParameter("@CapID", Global.System.Data.DbType.Int32, "CapID"))
+            Me.Adapter.UpdateCommand = Me.NewCommand("UPDATE Product SET TubeID = @TubeID, CapID = @CapID WHERE TubeID = @Original_TubeID AND CapID = @Original_CapID", New Global.Mono.Data.Sqlite.SqliteParameter("@TubeID", Global.System.Data.DbType.Int32, "TubeID"), New Global.Mono.Data.Sqlite.SqliteParameter("@CapID", Global.System.Data.DbType.Int32, "CapID"), New Global.Mono.Data.Sqlite.SqliteParameter("@Original_TubeID", Global.System.Data.DbType.Int32, "TubeID", Global.System.Data.DataRowVersion.Original), New Global.Mono.Data.Sqlite.SqliteParameter("@Original_CapID", Global.System.Data.DbType.Int32, "CapID", Global.System.Data.DataRowVersion.Original))
+            Me.Adapter.DeleteCommand = Me.NewCommand("DELETE FROM Product WHERE TubeID = @Original_TubeID AND CapID = @Original_CapID", New Global.Mono.Data.Sqlite.SqliteParameter("@Original_TubeID", Global.System.Data.DbType.Int32, "TubeID", Global.System.Data.DataRowVersion.Original), New Global.Mono.Data.Sqlite.SqliteParameter("@Original_CapID", Global.System.Data.DbType.Int32, "CapID", Global.System.Data.DataRowVersion.Original))
+        End Sub
+        
+        Public Overridable Function Insert(ByVal TubeID As Integer, ByVal CapID As Integer) As Integer
+            Dim command As Global.Mono.Data.Sqlite.SqliteCommand = Me.Adapter.InsertCommand
+            command.Parameters(0).Value = TubeID
+            command.Parameters(1).Value = CapID
+            Me.Connection.Open
+            Try 
+                Return command.ExecuteNonQuery
+            Finally
+                Me.Connection.Close
+            End Try
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Reads the view FullInfo: every product with its tube's and its cap's material.
+    '''</summary>
+    Public Class FullInfoTableAdapter
+        Inherits SqliteTableAdapter
+        
+        Public Overridable Function Fill(ByVal dataTable As materialsDataSet.FullInfoDataTable) As Integer
+            Return Me.FillBy(dataTable, Me.NewCommand("SELECT Tube_m_name, Tube_m_info, Tube_m_id, Cap_m_id, Cap_m_name, Cap_m_info, TubeID, CapID FROM FullInfo"))
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Writes the changed rows of a materialsDataSet through the table adapters that are set: inserts and updates
+    '''of materials before those of Product, which refers to them, and deletions the other way round.
+    '''</summary>
+    Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        Public Property materialsTableAdapter() As materialsTableAdapter
+        
+        Public Property ProductTableAdapter() As ProductTableAdapter
+        
+        Public Overridable Function UpdateAll(ByVal dataSet As materialsDataSet) As Integer
+            Dim result As Integer = 0
+            For Each state As Global.System.Data.DataViewRowState In New Global.System.Data.DataViewRowState() {Global.System.Data.DataViewRowState.Added, Global.System.Data.DataViewRowState.ModifiedCurrent}
+                result = (result + Me.UpdateRows(Me.materialsTableAdapter, dataSet.materials, state))
+                result = (result + Me.UpdateRows(Me.ProductTableAdapter, dataSet.Product, state))
+            Next
+            result = (result + Me.UpdateRows(Me.ProductTableAdapter, dataSet.Product, Global.System.Data.DataViewRowState.Deleted))
+            Return (result + Me.UpdateRows(Me.materialsTableAdapter, dataSet.materials, Global.System.Data.DataViewRowState.Deleted))
+        End Function
+        
+        Private Function UpdateRows(ByVal adapter As SqliteTableAdapter, ByVal table As Global.System.Data.DataTable, ByVal state As Global.System.Data.DataViewRowState) As Integer
+            If (adapter Is Nothing) Then
+                Return 0
+            End If
+            Return adapter.Update(table.Select(Nothing, Nothing, state))
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+        End Enum
+    End Class
+End Namespace
