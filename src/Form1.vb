@@ -29,8 +29,12 @@ Public Class Form1
         ' Tube id goes first, cap id second; CInt needs whole numbers in both boxes.
         Me.ProductTableAdapter1.Insert(CInt(Me.Material_idTextBox.Text), CInt(Me.Material_idTextBox1.Text))
         Me.FullInfoTableAdapter.Fill(Me.MaterialsDataSet.FullInfo)
-        ' Clearing both pickers blanks the bound boxes, so the next Add needs fresh selections.
+        ' Clearing both pickers and blanking their boxes means the next Add needs fresh selections.
         Me.CapDS.materials.Rows.Clear()
         Me.TubeDS.materials.Rows.Clear()
+        ' Mono's bindings leave the last values in the boxes once the tables are empty.
+        For Each box In {Me.Material_idTextBox, Me.Material_nameTextBox, Me.Material_infoTextBox, Me.Material_idTextBox1, Me.Material_nameTextBox1, Me.Material_infoTextBox1}
+            box.Clear()
+        Next
     End Sub
 End Class
