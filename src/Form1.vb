@@ -9,19 +9,21 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim selectForm As Form2 = New Form2
-        selectForm.ShowDialog()
-        Dim materialId As String = selectForm.MID
-        ' ClearBeforeFill is set, so this replaces any earlier tube choice.
-        Me.MaterialsTableAdapter.FillByMaterialID(Me.TubeDS.materials, materialId)
+        Using selectForm As Form2 = New Form2
+            selectForm.ShowDialog()
+            Dim materialId As String = selectForm.MID
+            ' ClearBeforeFill is set, so this replaces any earlier tube choice.
+            Me.MaterialsTableAdapter.FillByMaterialID(Me.TubeDS.materials, materialId)
+        End Using
 
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim selectForm As Form2 = New Form2
-        selectForm.ShowDialog()
-        Dim materialId As String = selectForm.MID
-        Me.MaterialsTableAdapter.FillByMaterialID(Me.CapDS.materials, materialId)
+        Using selectForm As Form2 = New Form2
+            selectForm.ShowDialog()
+            Dim materialId As String = selectForm.MID
+            Me.MaterialsTableAdapter.FillByMaterialID(Me.CapDS.materials, materialId)
+        End Using
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
