@@ -12,6 +12,8 @@ Public Class Form1
         Using selectForm As Form2 = New Form2
             selectForm.ShowDialog()
             Dim materialId As String = selectForm.MID
+            ' Closed without a choice: the earlier tube choice stays.
+            If materialId Is Nothing Then Return
             ' ClearBeforeFill is set, so this replaces any earlier tube choice.
             Me.MaterialsTableAdapter.FillByMaterialID(Me.TubeDS.materials, materialId)
         End Using
@@ -22,6 +24,7 @@ Public Class Form1
         Using selectForm As Form2 = New Form2
             selectForm.ShowDialog()
             Dim materialId As String = selectForm.MID
+            If materialId Is Nothing Then Return
             Me.MaterialsTableAdapter.FillByMaterialID(Me.CapDS.materials, materialId)
         End Using
     End Sub

@@ -77,6 +77,8 @@ Public Class FormsTests
             Pick(form.Button1, 2)
             Assert.Equal({"3", "Glass", "clear"}, {form.Material_idTextBox.Text, form.Material_nameTextBox.Text, form.Material_infoTextBox.Text})
             Assert.Equal("", form.Material_idTextBox1.Text)
+            Answer(form.Button1, Sub(dialog) dialog.Close())
+            Assert.Equal("Glass", form.TubeDS.materials.Single().material_name)
         End Using
     End Sub
 
@@ -87,6 +89,8 @@ Public Class FormsTests
             Pick(form.Button2, 1)
             Assert.Equal({"2", "Plastic", "light"}, {form.Material_idTextBox1.Text, form.Material_nameTextBox1.Text, form.Material_infoTextBox1.Text})
             Assert.Equal("", form.Material_idTextBox.Text)
+            Answer(form.Button2, Sub(dialog) dialog.Close())
+            Assert.Equal("Plastic", form.CapDS.materials.Single().material_name)
         End Using
     End Sub
 
