@@ -48,6 +48,7 @@ Partial Class Form2
         Me.MaterialsDataGridView.Location = New System.Drawing.Point(12, 12)
         Me.MaterialsDataGridView.Name = "MaterialsDataGridView"
         Me.MaterialsDataGridView.ReadOnly = True
+        Me.MaterialsDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.MaterialsDataGridView.Size = New System.Drawing.Size(338, 222)
         Me.MaterialsDataGridView.TabIndex = 1
         '
