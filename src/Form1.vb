@@ -32,7 +32,13 @@ Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If Me.Material_idTextBox.Text = "" Or Me.Material_idTextBox1.Text = "" Then Return
         ' Tube id goes first, cap id second; CInt needs whole numbers in both boxes.
-        Me.ProductTableAdapter1.Insert(CInt(Me.Material_idTextBox.Text), CInt(Me.Material_idTextBox1.Text))
+        Try
+            Me.ProductTableAdapter1.Insert(CInt(Me.Material_idTextBox.Text), CInt(Me.Material_idTextBox1.Text))
+        Catch ex As System.Data.Common.DbException
+            ' The database refuses the pair, as when that product is already stored: say so and keep both pickers.
+            MsgBox(ex.Message)
+            Return
+        End Try
         Me.FullInfoTableAdapter.Fill(Me.MaterialsDataSet.FullInfo)
         ' Clearing both pickers and blanking their boxes means the next Add needs fresh selections.
         Me.CapDS.materials.Rows.Clear()

@@ -29,22 +29,22 @@ Public Class FormsTests
         Return CStr(Execute("SELECT group_concat(TubeID || '-' || CapID, ' ') FROM (SELECT * FROM Product ORDER BY TubeID, CapID)"))
     End Function
 
-    ' Clicks a select button and answers the Form2 dialog that it opens.
-    Private Shared Sub Answer(ByVal selectButton As Button, ByVal reply As Action(Of Form2))
+    ' Clicks a button and answers the modal dialog of type T that it opens.
+    Private Shared Sub Answer(Of T As Form)(ByVal button As Button, ByVal reply As Action(Of T))
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
-                                       Dim dialog As Form2 = Application.OpenForms.OfType(Of Form2)().FirstOrDefault()
+                                       Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(open) open.Modal)
                                        If dialog Is Nothing Then Return
                                        timer.Stop()
                                        reply(dialog)
                                    End Sub
             timer.Start()
-            selectButton.PerformClick()
+            button.PerformClick()
         End Using
     End Sub
 
     Private Shared Sub Pick(ByVal selectButton As Button, ByVal row As Integer)
-        Answer(selectButton, Sub(dialog)
+        Answer(Of Form2)(selectButton, Sub(dialog)
                                  dialog.MaterialsDataGridView.Rows(row).Selected = True
                                  dialog.Button1.PerformClick()
                              End Sub)
@@ -77,7 +77,7 @@ Public Class FormsTests
             Pick(form.Button1, 2)
             Assert.Equal({"3", "Glass", "clear"}, {form.Material_idTextBox.Text, form.Material_nameTextBox.Text, form.Material_infoTextBox.Text})
             Assert.Equal("", form.Material_idTextBox1.Text)
-            Answer(form.Button1, Sub(dialog) dialog.Close())
+            Answer(Of Form2)(form.Button1, Sub(dialog) dialog.Close())
             Assert.Equal("Glass", form.TubeDS.materials.Single().material_name)
         End Using
     End Sub
@@ -89,7 +89,7 @@ Public Class FormsTests
             Pick(form.Button2, 1)
             Assert.Equal({"2", "Plastic", "light"}, {form.Material_idTextBox1.Text, form.Material_nameTextBox1.Text, form.Material_infoTextBox1.Text})
             Assert.Equal("", form.Material_idTextBox.Text)
-            Answer(form.Button2, Sub(dialog) dialog.Close())
+            Answer(Of Form2)(form.Button2, Sub(dialog) dialog.Close())
             Assert.Equal("Plastic", form.CapDS.materials.Single().material_name)
         End Using
     End Sub
@@ -100,7 +100,7 @@ Public Class FormsTests
             form.Show()
             Dim stayedOpen As Boolean
             Dim materialId As String = "2"
-            Answer(form.Button1, Sub(dialog)
+            Answer(Of Form2)(form.Button1, Sub(dialog)
                                      dialog.MID = materialId
                                      dialog.MaterialsDataGridView.ClearSelection()
                                      dialog.Button1.PerformClick()
@@ -126,6 +126,17 @@ Public Class FormsTests
             Assert.Equal(3, form.FullInfoDataGridView.Rows.Count)
             Assert.Equal(0, form.TubeDS.materials.Count + form.CapDS.materials.Count)
             Assert.Equal("", form.Material_idTextBox.Text & form.Material_idTextBox1.Text)
+            ' The same pair again: the database refuses it, a message says so and both picks stay.
+            Pick(form.Button1, 2)
+            Pick(form.Button2, 0)
+            Dim shown As Boolean
+            Answer(Of Form)(form.Button3, Sub(box)
+                                              shown = True
+                                              box.Close()
+                                          End Sub)
+            Assert.True(shown)
+            Assert.Equal("1-2 2-3 3-1", Products())
+            Assert.Equal("31", form.Material_idTextBox.Text & form.Material_idTextBox1.Text)
         End Using
     End Sub
 
